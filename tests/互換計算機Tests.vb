@@ -40,7 +40,7 @@ Public Class 互換計算機Tests
 
     <Fact>
     Public Sub StartsAndEndsOnEnd()
-        ' The README's start command, from the root of the checkout.
+        ' The README's start command, run from the root of the checkout; the captions' font is not needed here.
         Dim program = Process.Start(New ProcessStartInfo("mono", "src/bin/Debug/net48/WindowsApplication1.exe") With {
             .UseShellExecute = False, .WorkingDirectory = IO.Path.GetDirectoryName(New Uri(GetType(互換計算機Tests).Assembly.CodeBase).LocalPath) & "/../../../.."})
         ' End has the focus at start, so Space in the window presses it.
