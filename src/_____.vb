@@ -26,7 +26,7 @@ Public Class 互換計算機
         Else
             If TextBox1.Text <> "" Then
                 TextBox1.Text = Trim(TextBox1.Text)
-                If Not IsNumeric(TextBox1.Text) Then
+                If Not IsNumeric(TextBox1.Text) Or TextBox1.Text Like "*[!0-9.]*" Then
                     MsgBox("The inputted number is incorrect.")
                     TextBox1.Text = ""
                     TextBox1.Focus()
@@ -56,7 +56,7 @@ Public Class 互換計算機
             ' one box converts, the later boxes are worked out again from those results.
             If TextBox3.Text <> "" Then
                 TextBox3.Text = Trim(TextBox3.Text)
-                If Not IsNumeric(TextBox3.Text) Then
+                If Not IsNumeric(TextBox3.Text) Or TextBox3.Text Like "*[!01.]*" Then
                     MsgBox("The inputted number is incorrect.")
                     TextBox3.Text = ""
                     TextBox3.Focus()
@@ -81,7 +81,7 @@ Public Class 互換計算機
             End If
             If TextBox4.Text <> "" Then
                 TextBox4.Text = Trim(TextBox4.Text)
-                If Not IsNumeric(TextBox4.Text) Then
+                If Not IsNumeric(TextBox4.Text) Or TextBox4.Text Like "*[!0-7.]*" Then
                     MsgBox("The inputted number is incorrect.")
                     TextBox4.Text = ""
                     TextBox4.Focus()
@@ -108,7 +108,7 @@ Public Class 互換計算機
                 TextBox5.Text = Trim(TextBox5.Text)
                 ' A hex entry is checked separately from the other bases because IsNumeric would
                 ' reject the letters A to F.
-                If Not Uri.IsHexDigit(TextBox5.Text) Then
+                If Not Uri.IsHexDigit(TextBox5.Text) Or TextBox5.Text Like "*[!0-9A-Fa-f.]*" Then
                     MsgBox("The inputted number is incorrect.")
                     TextBox5.Text = ""
                     TextBox5.Focus()

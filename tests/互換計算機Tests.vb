@@ -104,6 +104,10 @@ Public Class 互換計算機Tests
     <InlineData(1, ".", "The inputted number is incorrect.", "")>
     <InlineData(2, ".", "The inputted number is incorrect.", "")>
     <InlineData(3, ".", "The inputted number is incorrect.", "")>
+    <InlineData(0, "1,000", "The inputted number is incorrect.", "")>
+    <InlineData(1, "12", "The inputted number is incorrect.", "")>
+    <InlineData(2, "9", "The inputted number is incorrect.", "")>
+    <InlineData(3, "1G", "The inputted number is incorrect.", "")>
     <InlineData(0, "1.5", "Only positive integers should be inputted.", "1.5")>
     <InlineData(0, "2147483648", "Overflowing number, please input a decimal number within 2 billion.", "2147483648")>
     <InlineData(1, "11111111111111111111111111111111", "Overflowing number, please input again.", "11111111111111111111111111111111")>
