@@ -43,9 +43,13 @@ Public Class 互換計算機Tests
         ' The README's start command, run from the root of the checkout; the captions' font is not needed here.
         Dim program = Process.Start(New ProcessStartInfo("mono", "src/bin/Debug/net48/WindowsApplication1.exe") With {
             .UseShellExecute = False, .WorkingDirectory = IO.Path.GetDirectoryName(New Uri(GetType(互換計算機Tests).Assembly.CodeBase).LocalPath) & "/../../../.."})
-        ' End has the focus at start, so Space in the window presses it.
-        Process.Start("timeout", "30 xdotool search --sync --name ^Calculator windowfocus --sync key space").WaitForExit()
-        Assert.True(program.WaitForExit(30000))
+        ' End has the focus at start, so Space in the window presses it. A key that comes before the
+        ' form is ready to take it is lost, so it is sent again until the program ends.
+        For tries = 1 To 30
+            Process.Start("timeout", "30 xdotool search --sync --name ^Calculator windowfocus --sync key space").WaitForExit()
+            If program.WaitForExit(1000) Then Exit For
+        Next
+        Assert.True(program.HasExited)
         Assert.Equal(0, program.ExitCode)
     End Sub
 
