@@ -34,7 +34,7 @@ Public Class 互換計算機
                     MsgBox("Only positive integers should be inputted.")
                     TextBox1.Focus()
                     TextBox1.SelectAll()
-                ElseIf Val(TextBox1.Text) > 2 ^ 31 - 1 Then
+                ElseIf Val(TextBox1.Text) > Integer.MaxValue Then
                     MsgBox("Overflowing number, please input a decimal number within 2 billion.")
                     TextBox1.Focus()
                     TextBox1.SelectAll()
